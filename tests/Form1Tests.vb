@@ -8,6 +8,7 @@ Public Class Form1Tests
     Private Shared Function Start(ByRef main As Thread) As Form
         main = New Thread(AddressOf Program05.Form1.Main)
         main.SetApartmentState(ApartmentState.STA)
+        main.IsBackground = True
         main.Start()
         For i As Integer = 1 To 300
             For Each f As Form In Application.OpenForms
@@ -52,6 +53,8 @@ Public Class Form1Tests
         main.Join(10000)
 
         Assert.Contains("%%Pages: 1" & vbLf, text)
+        ' A page with no text drawn on it carries no font.
+        Assert.Contains("%%BeginResource: font", text)
     End Sub
 
 End Class
