@@ -109,6 +109,7 @@ Public Class Form1
         cntY += cntLine
         e.Graphics.DrawString("                     ------------------", font, Brushes.Black, cntX, cntY)
 
+        font.Dispose()
         font = New Font("ＭＳ ゴシック", 17)
         cntLine = CInt(font.GetHeight(e.Graphics))
         cntY += cntLine
@@ -118,6 +119,7 @@ Public Class Form1
 
         ' Return to 9pt and recompute cntLine, or the card lines would be spaced at the 17pt
         ' height.
+        font.Dispose()
         font = New Font("ＭＳ ゴシック", 9)
         cntLine = CInt(font.GetHeight(e.Graphics))
         cntY += cntLine * 4
@@ -137,6 +139,7 @@ Public Class Form1
 
         cntY = CInt(cntY + cntLine * 4.1)
         e.Graphics.DrawString("ご署名", font, Brushes.Black, cntX, cntY)
+        font.Dispose()
 
         ' The slip is a single page, so the job ends here.
         e.HasMorePages = False
