@@ -204,8 +204,8 @@ namespace Program05
         }
 
         /// <summary>
-        /// This value must stay equal to the VBFixedString lengths below, which repeat it as a
-        /// literal 256. Change both together.
+        /// The length of each DEVICEID01 text block below, in both its MarshalAs and VBFixedString
+        /// attributes.
         /// </summary>
         private const Int32 LENGTH = 256;
 
@@ -218,13 +218,13 @@ namespace Program05
             /// 256 ANSI bytes inline. A value that fills the block carries no terminator, so trim
             /// at the first null or at the array end.
             /// </summary>
-            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(256)]
+            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(LENGTH)]
             public char[] MFG;
-            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(256)]
+            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(LENGTH)]
             public char[] CMD;
-            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(256)]
+            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(LENGTH)]
             public char[] MDL;
-            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(256)]
+            [MarshalAs(UnmanagedType.ByValArray, SizeConst = LENGTH), VBFixedString(LENGTH)]
             public char[] CLS;
             public Int32 PrnType;
         }
